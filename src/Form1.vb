@@ -229,7 +229,7 @@ Public Class Form1
     ''' this form.
     ''' </summary>
     Private Sub Button26_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button26.Click
-        Process.Start("Vdealornodeal")
+        Process.Start("Vdealornodeal.exe")
         Me.Close()
     End Sub
 

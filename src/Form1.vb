@@ -42,7 +42,7 @@ Public Class Form1
         Dim l1 As New List(Of String)
         Dim l2 As New List(Of String)
         With l1
-            .AddRange(New String() {"0.1", "0.10", "0.50", "1", "5", "10", "50", "100", "250", "500", "750", "1000", "3000", "5000", "10000", "15000", "20000", "35000", "50000", "75000", "100000", "250000"})
+            .AddRange(New String() {"0.01", "0.10", "0.50", "1", "5", "10", "50", "100", "250", "500", "750", "1000", "3000", "5000", "10000", "15000", "20000", "35000", "50000", "75000", "100000", "250000"})
         End With
         Dim rnd As New Random
         Dim index As Integer : Dim value As String
@@ -103,7 +103,7 @@ Public Class Form1
             bchosen += 1
             bxclick += 1
         End If
-        If DirectCast(sender, Button).Text = "£0.1" And haltgame = 0 Then
+        If DirectCast(sender, Button).Text = "£0.01" And haltgame = 0 Then
             DirectCast(sender, Button).Text = "1p"
             DirectCast(sender, Button).FlatAppearance.BorderColor = Color.Blue
         ElseIf DirectCast(sender, Button).Text = "£0.10" And haltgame = 0 Then
@@ -119,9 +119,9 @@ Public Class Form1
 
             End If
         End If
-        ' After 20 opened boxes only one other box and the player's remain. This enables the
-        ' player's box and forces an offer.
-        If bchosen = 20 Then
+        ' When the 20th box opens, only one other box and the player's remain. This enables the
+        ' player's box and forces the last offer, once: later clicks open no box.
+        If bchosen = 20 And bxclick > 0 Then
             Button23.Enabled = True
             bxclick = 3
         End If
@@ -208,7 +208,7 @@ Public Class Form1
         Button26.Visible = True
         TextBox1.Text = "£" + DirectCast(sender, Button).Tag
 
-        If DirectCast(sender, Button).Text = "£0.1" Then
+        If DirectCast(sender, Button).Text = "£0.01" Then
             DirectCast(sender, Button).Text = "1p"
         ElseIf DirectCast(sender, Button).Text = "£0.10" Then
             DirectCast(sender, Button).Text = "10p"

@@ -68,7 +68,7 @@ Public Class GameTests
     Public Sub DealsEachAmountToOneBox()
         Using f = NewGame()
             Dim dealt = Boxes(f).Select(Function(b) CStr(b.Tag)).OrderBy(Function(s) s).ToList()
-            Dim amounts = New List(Of String) From {"0.1", "0.10", "0.50", "1", "5", "10", "50", "100", "250", "500", "750", "1000", "3000", "5000", "10000", "15000", "20000", "35000", "50000", "75000", "100000", "250000"}
+            Dim amounts = New List(Of String) From {"0.01", "0.10", "0.50", "1", "5", "10", "50", "100", "250", "500", "750", "1000", "3000", "5000", "10000", "15000", "20000", "35000", "50000", "75000", "100000", "250000"}
             Assert.Equal(amounts.OrderBy(Function(s) s), dealt)
         End Using
     End Sub
@@ -95,7 +95,7 @@ Public Class GameTests
 
     <Fact>
     Public Sub SmallAmountsShowInPenceWithABlueBorder()
-        Using f = Play("0.1", "0.10", "0.50")
+        Using f = Play("0.01", "0.10", "0.50")
             Click(f, "Button25")
             MouseClick(BoxWith(f, "500"))
             Dim opened = Boxes(f).Where(Function(b) Not b.Enabled).ToList()
@@ -167,6 +167,7 @@ Public Class GameTests
             Assert.Equal(1, f.haltgame)
             Click(f, "Button25")
             Click(f, "Button23")
+            MouseClick(boxes(21))
             Assert.Equal("£" & CStr(boxes(0).Tag), Find(f, "TextBox1").Text)
             Assert.Contains(own.Text, {"£" & CStr(boxes(0).Tag), "1p", "10p", "50p"})
             AssertPlayAgainOffered(f)

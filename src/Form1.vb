@@ -45,11 +45,10 @@ Public Class Form1
             .AddRange(New String() {"0.01", "0.10", "0.50", "1", "5", "10", "50", "100", "250", "500", "750", "1000", "3000", "5000", "10000", "15000", "20000", "35000", "50000", "75000", "100000", "250000"})
         End With
         Dim rnd As New Random
-        Dim index As Integer : Dim value As String
+        Dim index As Integer
         For i = 1 To 22
             index = rnd.Next(0, l1.Count)
-            value = l1(index)
-            l2.Add(value)
+            l2.Add(l1(index))
             l1.RemoveAt(index)
         Next
         Button1.Tag = l2(0)

@@ -81,7 +81,7 @@ Public Class Form1
     ''' handler. Each later click opens a box, and only while haltgame is 0, so no box opens while
     ''' an offer is pending.
     ''' </summary>
-    Private Sub Button7_MouseClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Button22.MouseClick, Button21.MouseClick, Button20.MouseClick, Button19.MouseClick, Button18.MouseClick, Button17.MouseClick, Button16.MouseClick, Button15.MouseClick, Button14.MouseClick, Button13.MouseClick, Button12.MouseClick, Button11.MouseClick, Button10.MouseClick, Button9.MouseClick, Button8.MouseClick, Button7.MouseClick, Button6.MouseClick, Button5.MouseClick, Button4.MouseClick, Button3.MouseClick, Button2.MouseClick, Button1.MouseClick
+    Private Sub Box_MouseClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Button22.MouseClick, Button21.MouseClick, Button20.MouseClick, Button19.MouseClick, Button18.MouseClick, Button17.MouseClick, Button16.MouseClick, Button15.MouseClick, Button14.MouseClick, Button13.MouseClick, Button12.MouseClick, Button11.MouseClick, Button10.MouseClick, Button9.MouseClick, Button8.MouseClick, Button7.MouseClick, Button6.MouseClick, Button5.MouseClick, Button4.MouseClick, Button3.MouseClick, Button2.MouseClick, Button1.MouseClick
         If start = 0 Then
             Button23.Tag = DirectCast(sender, Button).Tag
             Button23.Text = "       " & DirectCast(sender, Button).Text
